@@ -238,9 +238,8 @@ Public Class Form1
         ' For example, Column 3 fills x = 60..79.
         CurrentColorBlockStartPosition = Column * ColorWidth    'This determines the horizontal position to start at for the block.
 
-        ' The row range includes both ends, so a block covers ColorHeight + 1 = 21 rows, the full
-        ' height of the 21-row bitmap.
-        For y = CurrentColorBlockStartHeightPosition To CurrentColorBlockStartHeightPosition + ColorHeight 'From vertical position to vertical (color) height... 
+        ' Like the columns, the rows stop at ColorHeight - 1, so a block is 20 by 20 pixels.
+        For y = CurrentColorBlockStartHeightPosition To CurrentColorBlockStartHeightPosition + ColorHeight - 1 'From vertical position to vertical (color) height... 
             For x = CurrentColorBlockStartPosition To (CurrentColorBlockStartPosition + ColorWidth - 1)    'from the color block start position (width-wise) to the end of the color width.
 
                 SimplePalette.SetPixel(x, y, CurrentColor)    'place the currentcolor in the palette at the current positions
