@@ -47,7 +47,7 @@ Public Class Form1
     'The Color A picking routine.
     Private Sub btnColorAPick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorAPick.Click
         CallingSubroutine = "btnColorAPick_Click"
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'Cancel keeps the earlier pick, if any.
         ColorA = ColorDialog1.Color
         pctColorA.BackColor = ColorA
         ColorAPicked = True
@@ -57,7 +57,7 @@ Public Class Form1
     'The Color B picking routine.
     Private Sub btnColorBPick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorBPick.Click
         CallingSubroutine = "btnColorBPick_Click"
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'Cancel keeps the earlier pick, if any.
         ColorB = ColorDialog1.Color
         pctColorB.BackColor = ColorB
         ColorBPicked = True
@@ -102,7 +102,8 @@ Public Class Form1
         ElseIf CDbl(txtNumberOfSteps.Text) < 1 Then
             MsgBox("Please enter at least 1 color!")
         Else 'that is, if it is a number 1 or more.
-            NumberOfSteps = CInt(txtNumberOfSteps.Text)
+            ' A number beyond the Integer range counts as Integer.MaxValue, so CheckPaletteSize refuses it.
+            NumberOfSteps = CInt(Math.Min(CDbl(txtNumberOfSteps.Text), Integer.MaxValue))
             StepsPicked = True
             CheckPaletteSize()
             OKButtonCheck()

@@ -2,8 +2,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Drives Form1 and Form2 through their controls, as a user would. The colour dialog and the
-''' message boxes are modal, so a timer closes each one that opens, as its Cancel or OK button
-''' would, and keeps the text of each message box.
+''' message boxes are modal, so a timer answers each one that opens with its OK button, or the
+''' colour dialog with Cancel where a test asks, and keeps the text of each message box.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
@@ -11,6 +11,7 @@ Public Class Form1Tests
     Private ReadOnly Main As New Form1()
     Private ReadOnly Messages As New List(Of String)
     Private WithEvents Closer As New Timer With {.Interval = 50}
+    Private Answer As String = "OK"
 
     Public Sub New()
         Main.Show()
@@ -29,7 +30,7 @@ Public Class Form1Tests
             ' Mono's message box keeps its text in this field.
             Dim MessageText = Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If MessageText IsNot Nothing Then Messages.Add(CStr(MessageText.GetValue(Dialog)))
-            Dialog.Close()
+            Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = Answer).PerformClick()
         Next
     End Sub
 
@@ -81,8 +82,9 @@ Public Class Form1Tests
         Main.txtNumberOfSteps.Text = "x"
         Main.txtNumberOfSteps.Text = "0"
         Main.txtNumberOfSteps.Text = "51"
-        Assert.Equal({"Only numbers!", "Please enter at least 1 color!",
-                      "You have chosen too many color steps. Please choose a smaller  number."}, Messages)
+        Main.txtNumberOfSteps.Text = "99999999999"
+        Dim TooMany = "You have chosen too many color steps. Please choose a smaller  number."
+        Assert.Equal({"Only numbers!", "Please enter at least 1 color!", TooMany, TooMany}, Messages)
         Assert.False(Main.btnOK.Enabled)
 
         Main.txtNumberOfSteps.Text = "50"
@@ -95,6 +97,12 @@ Public Class Form1Tests
         Pick(Main.btnColorAPick, Color.Red)
         Main.rdb3steps.Checked = True
         Assert.False(Main.btnOK.Enabled)
+        ' Cancelling the colour dialog picks nothing.
+        Answer = "Cancel"
+        Pick(Main.btnColorBPick, Color.Blue)
+        Assert.False(Main.btnOK.Enabled)
+        Assert.NotEqual(Color.Blue, Main.pctColorB.BackColor)
+        Answer = "OK"
         Pick(Main.btnColorBPick, Color.Blue)
         Assert.True(Main.btnOK.Enabled)
     End Sub
